@@ -28,3 +28,81 @@ Public Class TaxTable
 		End Set
 	End Property
 End Class
+
+<System.Xml.Serialization.XmlTypeAttribute(AnonymousType := true, [Namespace] := "urn:OECD:StandardAuditFile-Tax:PT_1.03_01"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "2.0.50727.42")>  _
+Public Class TaxTableEntry
+	
+	Private taxTypeField As String
+	
+	Private taxCountryRegionField As String
+	
+	Private taxCodeField As String
+	
+	Private descriptionField As String
+	
+	Private itemField As Decimal
+	
+	Private itemElementNameField As ItemChoiceType
+	
+	Public Property TaxType() As String
+		Get
+			Return Me.taxTypeField
+		End Get
+		Set
+			Me.taxTypeField = value
+		End Set
+	End Property
+	
+	Public Property TaxCountryRegion() As String
+		Get
+			Return Me.taxCountryRegionField
+		End Get
+		Set
+			Me.taxCountryRegionField = value
+		End Set
+	End Property
+	
+	Public Property TaxCode() As String
+		Get
+			Return Me.taxCodeField
+		End Get
+		Set
+			Me.taxCodeField = value
+		End Set
+	End Property
+	
+	Public Property Description() As String
+		Get
+			Return Me.descriptionField
+		End Get
+		Set
+			Me.descriptionField = value
+		End Set
+	End Property
+	
+	<System.Xml.Serialization.XmlElementAttribute("TaxAmount", GetType(Decimal)),  _
+	 System.Xml.Serialization.XmlElementAttribute("TaxPercentage", GetType(Decimal)),  _
+	 System.Xml.Serialization.XmlChoiceIdentifierAttribute("ItemElementName")>  _
+	Public Property Item() As Decimal
+		Get
+			Return Me.itemField
+		End Get
+		Set
+			Me.itemField = value
+		End Set
+	End Property
+	
+	<System.Xml.Serialization.XmlIgnoreAttribute()>  _
+	Public Property ItemElementName() As ItemChoiceType
+		Get
+			Return Me.itemElementNameField
+		End Get
+		Set
+			Me.itemElementNameField = value
+		End Set
+	End Property
+End Class
