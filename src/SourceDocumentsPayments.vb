@@ -133,3 +133,73 @@ Public Class SourceDocumentsPaymentsPaymentLineSourceDocumentID
 		End Set
 	End Property
 End Class
+
+<System.Xml.Serialization.XmlTypeAttribute(AnonymousType := true, [Namespace] := "urn:OECD:StandardAuditFile-Tax:PT_1.03_01"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "2.0.50727.42")>  _
+Public Class SourceDocumentsPaymentsPayment
+	
+	Private lineField() As SourceDocumentsPaymentsPaymentLine
+	
+	Private documentTotalsField As SourceDocumentsPaymentsPaymentDocumentTotals
+	
+	<System.Xml.Serialization.XmlElementAttribute("Line")>  _
+	Public Property Line() As SourceDocumentsPaymentsPaymentLine()
+		Get
+			Return Me.lineField
+		End Get
+		Set
+			Me.lineField = value
+		End Set
+	End Property
+	
+	Public Property DocumentTotals() As SourceDocumentsPaymentsPaymentDocumentTotals
+		Get
+			Return Me.documentTotalsField
+		End Get
+		Set
+			Me.documentTotalsField = value
+		End Set
+	End Property
+End Class
+
+<System.Xml.Serialization.XmlTypeAttribute(AnonymousType := true, [Namespace] := "urn:OECD:StandardAuditFile-Tax:PT_1.03_01"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "2.0.50727.42")>  _
+Public Class SourceDocumentsPaymentsPaymentLine
+	
+	Private sourceDocumentIDField() As SourceDocumentsPaymentsPaymentLineSourceDocumentID
+	
+	<System.Xml.Serialization.XmlElementAttribute("SourceDocumentID")>  _
+	Public Property SourceDocumentID() As SourceDocumentsPaymentsPaymentLineSourceDocumentID()
+		Get
+			Return Me.sourceDocumentIDField
+		End Get
+		Set
+			Me.sourceDocumentIDField = value
+		End Set
+	End Property
+End Class
+
+<System.Xml.Serialization.XmlTypeAttribute(AnonymousType := true, [Namespace] := "urn:OECD:StandardAuditFile-Tax:PT_1.03_01"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "2.0.50727.42")>  _
+Public Class SourceDocumentsPaymentsPaymentDocumentTotals
+	
+	Private settlementField As SourceDocumentsPaymentsPaymentDocumentTotalsSettlement
+	
+	Public Property Settlement() As SourceDocumentsPaymentsPaymentDocumentTotalsSettlement
+		Get
+			Return Me.settlementField
+		End Get
+		Set
+			Me.settlementField = value
+		End Set
+	End Property
+End Class
